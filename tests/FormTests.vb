@@ -44,6 +44,21 @@ Public Class FormTests
         Return Open()
     End Function
 
+    ' Starts Form1 and opens 設定 from it.
+    Private Function Settings() As Form8
+        Start().Button1.PerformClick()
+        Return Forms.Form8
+    End Function
+
+    ' On カテゴリ並替, selects the second category and clicks ▲.
+    Private Function MoveUp() As Form8
+        Dim g = Settings()
+        g.TabControl1.SelectedIndex = 1
+        g.DataGridView1.CurrentCell = g.DataGridView1(0, 1)
+        g.Button3.PerformClick()
+        Return g
+    End Function
+
     Private Function Headings(f As Form1) As String()
         Return Enumerable.Range(3, 4).Select(Function(i) f.DataGridView1.Columns(i).HeaderCell.Value.ToString).ToArray
     End Function
@@ -61,8 +76,7 @@ Public Class FormTests
 
     <Fact>
     Public Sub SettingsShowsSavedValuesAndCategories()
-        Start().Button1.PerformClick()
-        Dim g = Forms.Form8
+        Dim g = Settings()
         Assert.Equal({"購入日", "", "", "税込"}, {g.TextBox1.Text, g.TextBox2.Text, g.TextBox3.Text, g.TextBox4.Text})
         Assert.Equal({"食費", "交通"}, Column(g.DataGridView1, 0))
 
@@ -75,24 +89,18 @@ Public Class FormTests
 
     <Fact>
     Public Sub SavingParametersKeepsQuotesAndFallsBackToDefaults()
-        Dim f = Start()
-        f.Button1.PerformClick()
-        Dim g = Forms.Form8
+        Dim g = Settings()
         g.TextBox1.Text = ""
         g.TextBox2.Text = "O'Neil"
         g.Button1.PerformClick()
         Assert.Equal({"日付２|O'Neil", "金額等２|税込"}, Sql("DB2.db", "select * from パラメータ order by 項目"))
-        Assert.Equal({"日付１", "O'Neil", "金額等１", "税込"}, Headings(f))
+        Assert.Equal({"日付１", "O'Neil", "金額等１", "税込"}, Headings(Forms.Form1))
         Assert.True(g.IsDisposed)
     End Sub
 
     <Fact>
     Public Sub ArrowsMoveTheSelectedCategoryWithinTheList()
-        Start().Button1.PerformClick()
-        Dim g = Forms.Form8
-        g.TabControl1.SelectedIndex = 1
-        g.DataGridView1.CurrentCell = g.DataGridView1(0, 1)
-        g.Button3.PerformClick()
+        Dim g = MoveUp()
         Assert.Equal({"交通", "食費"}, Column(g.DataGridView1, 0))
         Assert.Equal(0, g.DataGridView1.CurrentCell.RowIndex)
         g.Button3.PerformClick()
@@ -107,23 +115,17 @@ Public Class FormTests
 
     <Fact>
     Public Sub SavingCategoryOrderRenumbersAndReordersTheList()
-        Dim f = Start()
-        f.Button1.PerformClick()
-        Dim g = Forms.Form8
-        g.TabControl1.SelectedIndex = 1
-        g.DataGridView1.CurrentCell = g.DataGridView1(0, 1)
-        g.Button3.PerformClick()
+        Dim g = MoveUp()
         g.Button1.PerformClick()
         Assert.Equal({"交通|1", "食費|2"}, Sql("DB2.db", "select * from カテゴリ order by Ｎｏ"))
         Assert.Equal({"日付１|購入日", "金額等２|税込"}, Sql("DB2.db", "select * from パラメータ order by 項目"))
-        Assert.Equal({"電車", "昼食", "夕食"}, Column(f.DataGridView1, 2))
+        Assert.Equal({"電車", "昼食", "夕食"}, Column(Forms.Form1.DataGridView1, 2))
         Assert.True(g.IsDisposed)
     End Sub
 
     <Fact>
     Public Sub ClosingSavesNothing()
-        Start().Button1.PerformClick()
-        Dim g = Forms.Form8
+        Dim g = Settings()
         g.TextBox1.Text = "変更"
         g.Button2.PerformClick()
         Assert.True(g.IsDisposed)
