@@ -38,7 +38,7 @@ Public Class FormTests
     ' A first start makes the schema; the files are filled and Form1 starts again on them.
     Private Function Start() As Form1
         Open()
-        Sql("DB2.db", "insert into パラメータ (項目,値) values ('日付１',?), ('金額等２',?)", "購入日", "税込")
+        Sql("DB2.db", "insert into パラメータ (項目,値) values (?,?), (?,?)", "日付１", "購入日", "金額等２", "税込")
         Sql("DB2.db", "insert into カテゴリ (カテゴリ,Ｎｏ) values (?,?), (?,?)", "交通", 2, "食費", 1)
         Sql("DB1.db", "insert into データ (カテゴリ,名称) values (?,?), (?,?), (?,?)", "交通", "電車", "食費", "昼食", "食費", "夕食")
         Return Open()
