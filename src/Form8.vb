@@ -134,6 +134,9 @@ Public Class Form8
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
+        If DataGridView1.CurrentCell Is Nothing Then
+            Exit Sub
+        End If
         Dim w As Integer = DataGridView1.CurrentCell.RowIndex
         ' Only the cell texts are swapped, and the selection follows the moved item so repeated
         ' clicks keep moving it.
@@ -148,6 +151,9 @@ Public Class Form8
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
 
+        If DataGridView1.CurrentCell Is Nothing Then
+            Exit Sub
+        End If
         Dim w As Integer = DataGridView1.CurrentCell.RowIndex
         If w < DataGridView1.RowCount - 1 Then
             Dim st As String = DataGridView1.Rows(w).Cells(0).Value

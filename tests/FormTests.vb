@@ -85,6 +85,9 @@ Public Class FormTests
         Forms.Form1.Button1.PerformClick()
         Assert.NotSame(g, Forms.Form8)
         Assert.Equal(0, Forms.Form8.DataGridView1.Rows.Count)
+        Forms.Form8.TabControl1.SelectedIndex = 1
+        Forms.Form8.Button3.PerformClick()
+        Forms.Form8.Button4.PerformClick()
     End Sub
 
     <Fact>
